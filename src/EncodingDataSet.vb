@@ -1,0 +1,7 @@
+Partial Class EncodingDataSet
+
+    Partial Class EncodingDataTable
+
+    End Class
+
+End Class
