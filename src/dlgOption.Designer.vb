@@ -30,10 +30,10 @@ Partial Class dlgOption
         Me.btnReset = New System.Windows.Forms.Button
         Me.lstAvailable = New System.Windows.Forms.ListBox
         Me.SupportEncodingBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.SupportEncodingDS = New Converter.EncodingDataSet
+        Me.SupportEncodingDS = New Global.Converter.EncodingDataSet
         Me.lstAA = New System.Windows.Forms.ListBox
         Me.AAEncodingBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.AAEncodingDS = New Converter.EncodingDataSet
+        Me.AAEncodingDS = New Global.Converter.EncodingDataSet
         Me.labAvailable = New System.Windows.Forms.Label
         Me.labAA = New System.Windows.Forms.Label
         Me.tlpMain = New System.Windows.Forms.TableLayoutPanel
@@ -308,7 +308,7 @@ Partial Class dlgOption
     Friend WithEvents chkSC As System.Windows.Forms.CheckBox
     Friend WithEvents chkTC As System.Windows.Forms.CheckBox
     Friend WithEvents SupportEncodingBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents SupportEncodingDS As Converter.EncodingDataSet
+    Friend WithEvents SupportEncodingDS As Global.Converter.EncodingDataSet
     Friend WithEvents AAEncodingBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents AAEncodingDS As Converter.EncodingDataSet
+    Friend WithEvents AAEncodingDS As Global.Converter.EncodingDataSet
 End Class
