@@ -169,7 +169,7 @@ Public Class Converter
         ' would share the same backup.
         Dim backup As String = System.IO.Path.ChangeExtension(filename, ".bak")
         If My.Computer.FileSystem.FileExists(backup) Then
-            My.Computer.FileSystem.DeleteFile(backup, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.SendToRecycleBin)
+            FileIO.FileSystem.DeleteFile(backup, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.SendToRecycleBin)
         End If
         My.Computer.FileSystem.RenameFile(filename, My.Computer.FileSystem.GetName(backup))
     End Sub
