@@ -115,7 +115,7 @@ Partial Class dlgOption
         '
         Me.SupportEncodingBindingSource.DataMember = "Encoding"
         Me.SupportEncodingBindingSource.DataSource = Me.SupportEncodingDS
-        Me.SupportEncodingBindingSource.Sort = "Display Name"
+        Me.SupportEncodingDS.DefaultViewManager.DataViewSettings("Encoding").Sort = "Display Name"
         '
         'SupportEncodingDS
         '
@@ -140,7 +140,7 @@ Partial Class dlgOption
         '
         Me.AAEncodingBindingSource.DataMember = "Encoding"
         Me.AAEncodingBindingSource.DataSource = Me.AAEncodingDS
-        Me.AAEncodingBindingSource.Sort = "Display Name"
+        Me.AAEncodingDS.DefaultViewManager.DataViewSettings("Encoding").Sort = "Display Name"
         '
         'AAEncodingDS
         '
