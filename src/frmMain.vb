@@ -95,15 +95,21 @@ Public Class frmMain
     End Sub
 
     Private Sub ShowMain(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmiShowMain.Click
+        ' Under Mono, Show raises Resize while the window still reads as minimized, which would
+        ' hide it again, so Resize is not handled until the window is restored.
+        RemoveHandler Me.Resize, AddressOf frmMain_Resize
         Me.Show()
         ' Show leaves the window minimized, so the state must be reset to Normal.
         Me.WindowState = FormWindowState.Normal
+        AddHandler Me.Resize, AddressOf frmMain_Resize
     End Sub
 
     Private Sub niMain_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles niMain.MouseDoubleClick
         If e.Button = Windows.Forms.MouseButtons.Left Then
+            RemoveHandler Me.Resize, AddressOf frmMain_Resize
             Me.Show()
             Me.WindowState = FormWindowState.Normal
+            AddHandler Me.Resize, AddressOf frmMain_Resize
         End If
     End Sub
 #End Region
