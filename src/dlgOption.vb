@@ -32,6 +32,8 @@ Public Class dlgOption
         My.Settings.Save()
         MsgBox("Please Reload Application")
         Application.Exit()
+        ' Under Mono, Application.Exit called from a dialog leaves the main message loop running.
+        End
 
     End Sub
 
