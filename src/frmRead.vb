@@ -118,10 +118,12 @@ Public Class frmRead
     End Sub
 
 
-    Private Sub frmRead_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.PreviewKeyDownEventArgs) Handles Me.PreviewKeyDown
+    Private Sub frmRead_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' The box is read-only, so the form's key preview supplies Ctrl+C and Ctrl+V.
         If e.Control And e.KeyCode = Keys.C Then
             Copy(sender, New EventArgs)
+            ' Under Mono the box would then copy its empty selection over the text.
+            e.Handled = True
         ElseIf e.Control And e.KeyCode = Keys.V Then
             Paste(sender, New EventArgs)
         End If

@@ -33,6 +33,7 @@ Public Class OptionTests
         Finally
             Settings.CharacterSet = stored
             Settings.DefaultSimplifiedChinese = False
+            Settings.Save()
             main.Close()
         End Try
     End Sub

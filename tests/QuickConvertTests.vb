@@ -28,11 +28,13 @@ Public Class QuickConvertTests
     End Sub
 
     <Fact>
-    Public Sub ContextMenuConvertsWidthAndScript()
+    Public Sub KeysAndContextMenuConvertWidthAndScript()
         Dim main = StartMain()
         main.tsmiQC.PerformClick()
         Dim read = Forms.frmRead
-        read.txt.Text = "ＡＢＣ１２３"
+        My.Computer.Clipboard.SetText("ＡＢＣ１２３")
+        PressKeys(read, Keys.Control Or Keys.V)
+        Assert.Equal("ＡＢＣ１２３", read.txt.Text)
         read.ToNarrowToolStripMenuItem.PerformClick()
         Assert.Equal("ABC123", read.txt.Text)
         read.ToWideToolStripMenuItem.PerformClick()
@@ -42,6 +44,8 @@ Public Class QuickConvertTests
         Assert.Equal("汉语", read.txt.Text)
         read.ToTraditionalChineseToolStripMenuItem.PerformClick()
         Assert.Equal("漢語", read.txt.Text)
+        PressKeys(read, Keys.Control Or Keys.C)
+        Assert.Equal("漢語", My.Computer.Clipboard.GetText())
         read.Close()
         main.Close()
     End Sub
@@ -55,5 +59,10 @@ Public Class QuickConvertTests
         Assert.Equal(names.OrderBy(Function(n) n, StringComparer.CurrentCulture).ToList(), names)
         Assert.Contains(Text.Encoding.UTF32.CodePage, dialog.cmbCode.Items.Cast(Of Data.DataRowView)().Select(Function(r) CInt(r("CodePage"))))
         dialog.Close()
+    End Sub
+
+    ''' <summary>Raises the form's KeyDown, as a key pressed in the window does.</summary>
+    Private Sub PressKeys(ByVal form As Form, ByVal keys As Keys)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {New KeyEventArgs(keys)})
     End Sub
 End Class
