@@ -143,7 +143,13 @@ Public Class Converter
             Case ConvertMode.Converting
                 Dim sr As New StreamReader(msSource)
                 If EncodingDestination Is Nothing Then Throw New Exception("ERROR no Set Destrination Encoding")
-                Dim tempstr As Byte() = Convert(EncodingSource, EncodingDestination, sr.ReadToEnd())
+                Dim sourceText As String = sr.ReadToEnd()
+                If isToSimplifiedChinese Then
+                    sourceText = ToSimplifiedChinese(sourceText)
+                ElseIf isToTraditionalChinese Then
+                    sourceText = ToTraditionalChinese(sourceText)
+                End If
+                Dim tempstr As Byte() = Convert(EncodingSource, EncodingDestination, sourceText)
                 ' Empty source gives Nothing, which leaves the destination empty.
                 If tempstr IsNot Nothing Then msDestination.Write(tempstr, 0, tempstr.Length)
             Case ConvertMode.File

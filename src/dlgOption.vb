@@ -46,7 +46,7 @@ Public Class dlgOption
         Dim ei As System.Text.EncodingInfo
 
         For Each ei In System.Text.Encoding.GetEncodings
-            SupportEncodingDS.Encoding.AddEncodingRow(ei.Name, ei.DisplayName, ei.CodePage)
+            SupportEncodingDS.Encoding.AddEncodingRow(ei.Name, ei.GetEncoding().EncodingName, ei.CodePage)
         Next
 
         Dim sr As New System.IO.StringReader(My.Settings.CharacterSet)

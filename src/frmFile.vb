@@ -199,9 +199,11 @@ Public Class frmFile
 
                 If My.Computer.FileSystem.FileExists(FilePath) Then
                     Dim c As New Converter(FilePath)
-                    ' Each file gets its own Converter. Only the source encoding is carried over
-                    ' from the previewed one.
+                    ' Each file gets its own Converter. The source encoding and the script
+                    ' conversion are carried over from the previewed one.
                     c.SourceEncoding = Me.Converter.SourceEncoding
+                    c.SimplifiedChinese = Me.Converter.SimplifiedChinese
+                    c.TraditionalChinese = Me.Converter.TraditionalChinese
                     c.Convert()
 
                     ' DefaultSave keeps the in-place Save; otherwise the file is written in the

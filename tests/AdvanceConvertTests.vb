@@ -19,6 +19,13 @@ Public Class AdvanceConvertTests
         Dim path = IO.Path.GetTempFileName()
         converter.Save(path)
         Assert.Equal(big5, IO.File.ReadAllBytes(path))
+
+        ' Simplified Chinese is applied before the text is encoded.
+        code.tscbdst.ComboBox.SelectedValue = 65001
+        code.tsbSimplifiedChinese.PerformClick()
+        code.tsbConvert.PerformClick()
+        converter.Save(path)
+        Assert.Equal(New Byte() {&HE6, &HB1, &H89, &HE5, &HAD, &H97}, IO.File.ReadAllBytes(path))
         code.Close()
         main.Close()
     End Sub

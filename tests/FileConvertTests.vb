@@ -27,7 +27,7 @@ Public Class FileConvertTests
     Public Sub SavesEachFileAsUtf8AndKeepsTheOriginalAsBak()
         Dim folder = Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
         Dim a = Big5File(folder, "a.txt", "漢語頭髮")
-        Dim b = Big5File(folder, "b.txt", "中文字")
+        Dim b = Big5File(folder, "b.txt", "第二個")
         Dim gone = Big5File(folder, "gone.txt", "字")
         Dim form = OpenFiles(a, b, gone)
         File.Delete(gone)
@@ -47,7 +47,15 @@ Public Class FileConvertTests
             ' The second round replaces the older backup with what the file held before it.
             Assert.Equal(before, File.ReadAllBytes(IO.Path.ChangeExtension(a, ".bak")))
         Next
-        Assert.Equal("中文字", File.ReadAllText(b, Encoding.UTF8))
+        Assert.Equal("第二個", File.ReadAllText(b, Encoding.UTF8))
+
+        ' Simplified Chinese reaches every saved file, not only the preview.
+        form.tsbSimplifiedChinese.PerformClick()
+        form.tsbConvert.PerformClick()
+        form.tssbSave.PerformButtonClick()
+        WaitFor(Function() form.tlBar.Enabled)
+        Assert.Equal("汉语头发", File.ReadAllText(a, Encoding.UTF8))
+        Assert.Equal("第二个", File.ReadAllText(b, Encoding.UTF8))
         form.Close()
     End Sub
 

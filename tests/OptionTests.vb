@@ -8,6 +8,7 @@ Public Class OptionTests
         options.Show()
         Assert.DoesNotContain(932, options.lstAvailable.Items.Cast(Of Data.DataRowView)().Select(Function(r) CInt(r("CodePage"))))
         options.lstAvailable.SelectedValue = 936
+        Assert.Equal(Text.Encoding.GetEncoding(936).EncodingName, options.lstAvailable.Text)
         options.btnAdd.PerformClick()
         options.lstAA.SelectedValue = 932
         options.btnDel.PerformClick()
