@@ -74,18 +74,8 @@ Public Class frmCode
 
         Converter.SourceEncoding = srcEncoding
         Converter.DestinationEncoding = dstEncoding
-
-        If tsbSimplifiedChinese.CheckState = CheckState.Checked Then
-            Converter.SimplifiedChinese = True
-        Else
-            Converter.SimplifiedChinese = False
-        End If
-
-        If tsbTraditionalChinese.CheckState = CheckState.Checked Then
-            Converter.TraditionalChinese = True
-        Else
-            Converter.TraditionalChinese = False
-        End If
+        Converter.SimplifiedChinese = (tsbSimplifiedChinese.CheckState = CheckState.Checked)
+        Converter.TraditionalChinese = (tsbTraditionalChinese.CheckState = CheckState.Checked)
 
         ' Source text is handed to the converter only when it has changed since the last
         ' conversion.
