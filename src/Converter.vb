@@ -79,6 +79,7 @@ Public Class Converter
         End Get
         Set(ByVal value As Encoding)
             EncodingSource = value
+            isConverted = False
         End Set
     End Property
 

@@ -36,6 +36,9 @@ Public Class frmCode
             .DisplayMember = dstEncodings.Display_NameColumn.ColumnName
             .ValueMember = dstEncodings.CodePageColumn.ColumnName
         End With
+
+        ' The converter has no encodings until the first Convert, so saving waits for it.
+        tssbSave.Enabled = False
     End Sub
 
     ''' <summary>
@@ -87,6 +90,7 @@ Public Class frmCode
         Converter.Convert()
 
         txtdst.Text = Converter.DestinationString
+        tssbSave.Enabled = True
     End Sub
 
     Private Sub txtsrc_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtsrc.TextChanged

@@ -9,7 +9,10 @@ Public Class AdvanceConvertTests
         code.tscbsrc.ComboBox.SelectedValue = 65001
         code.tscbdst.ComboBox.SelectedValue = 950
         Assert.Equal(65001, CInt(code.tscbsrc.ComboBox.SelectedValue))
+        ' Saving before any Convert would find no encoding set.
+        Assert.False(code.tssbSave.Enabled)
         code.tsbConvert.PerformClick()
+        Assert.True(code.tssbSave.Enabled)
         Dim big5 As Byte() = {&HBA, &H7E, &HA6, &H72}
         ' The right box reads the converted bytes back as the converter's DestinationString does.
         Assert.Equal(New IO.StreamReader(New IO.MemoryStream(big5)).ReadToEnd(), code.txtdst.Text)

@@ -64,6 +64,9 @@ Public Class FileConvertTests
         Dim path = IO.Path.GetTempFileName()
         File.WriteAllBytes(path, big5.GetBytes("漢字"))
         Using c As New Converter(path)
+            ' A result read under one encoding must not be saved after choosing another.
+            c.SourceEncoding = Encoding.UTF8
+            c.Convert()
             c.SourceEncoding = big5
             c.BackupFile = False
             c.Save(Encoding.Unicode)
