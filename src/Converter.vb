@@ -182,8 +182,8 @@ Public Class Converter
     End Sub
     Public Sub Save()
         If isConverted = False Then Me.Convert()
-        ' Converting mode has no file name, so this overload writes nothing.
-        If Mode = ConvertMode.Converting Then Exit Sub
+        ' Only File mode has a file name, so in the other modes this overload writes nothing.
+        If Mode <> ConvertMode.File Then Exit Sub
         ' The original is renamed away before writing. With backup off, the file is simply
         ' overwritten.
         If My.Computer.FileSystem.FileExists(filename) Then SaveBackupFile()
@@ -192,7 +192,7 @@ Public Class Converter
 
     Public Sub Save(ByVal code As Encoding)
         If isConverted = False Then Me.Convert()
-        If Mode = ConvertMode.Converting Then Exit Sub
+        If Mode <> ConvertMode.File Then Exit Sub
         If My.Computer.FileSystem.FileExists(filename) Then SaveBackupFile()
         My.Computer.FileSystem.WriteAllText(filename, DestinationString, False, code)
     End Sub

@@ -45,9 +45,10 @@ Public Class frmFile
     End Sub
 
     Private Sub Save(ByVal sender As Object, ByVal e As System.EventArgs) Handles tssbSave.ButtonClick
-        ' Converter stays Nothing until NewFile finds an existing first file.
+        ' Converter is Nothing unless NewFile found an existing first file.
         If Converter Is Nothing Then Return
         tlBar.Enabled = False
+        cmslv.Enabled = False
 
         Dim d As New DoWorkList
 
@@ -66,6 +67,7 @@ Public Class frmFile
             Dim c As Encoding = Encoding.GetEncoding(CInt(dlgAdvanceSave.cmbCode.SelectedValue))
 
             tlBar.Enabled = False
+            cmslv.Enabled = False
             Dim d As New DoWorkList
 
             For i As Integer = 0 To lvFile.Items.Count - 1
@@ -97,6 +99,7 @@ Public Class frmFile
 
     Private Sub DeleteAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteAllToolStripMenuItem.Click
         lvFile.Items.Clear()
+        Converter = Nothing
         newFirst = True
         txt.Text = ""
         tssbSave.Enabled = False
@@ -126,6 +129,8 @@ Public Class frmFile
     End Sub
 
     Private Sub NewFile()
+        ' The old preview's Converter goes, so nothing is converted for a file no longer listed.
+        Converter = Nothing
         If lvFile.Items.Count > 0 Then
             lvFile.Items(0).Selected = True
 
@@ -198,23 +203,28 @@ Public Class frmFile
                 state.index = index
 
                 If My.Computer.FileSystem.FileExists(FilePath) Then
-                    Dim c As New Converter(FilePath)
-                    ' Each file gets its own Converter. The source encoding and the script
-                    ' conversion are carried over from the previewed one.
-                    c.SourceEncoding = Me.Converter.SourceEncoding
-                    c.SimplifiedChinese = Me.Converter.SimplifiedChinese
-                    c.TraditionalChinese = Me.Converter.TraditionalChinese
-                    c.Convert()
+                    ' A locked or read-only file fails alone: its row says ERROR and the rest go on.
+                    Try
+                        Dim c As New Converter(FilePath)
+                        ' Each file gets its own Converter. The source encoding and the script
+                        ' conversion are carried over from the previewed one.
+                        c.SourceEncoding = Me.Converter.SourceEncoding
+                        c.SimplifiedChinese = Me.Converter.SimplifiedChinese
+                        c.TraditionalChinese = Me.Converter.TraditionalChinese
+                        c.Convert()
 
-                    ' DefaultSave keeps the in-place Save; otherwise the file is written in the
-                    ' encoding picked in the dialog.
-                    If argument.DefaultSave Then
-                        c.Save()
-                    Else
-                        c.Save(argument.Code)
-                    End If
+                        ' DefaultSave keeps the in-place Save; otherwise the file is written in the
+                        ' encoding picked in the dialog.
+                        If argument.DefaultSave Then
+                            c.Save()
+                        Else
+                            c.Save(argument.Code)
+                        End If
 
-                    state.state = "Done"
+                        state.state = "Done"
+                    Catch ex As Exception
+                        state.state = "ERROR"
+                    End Try
                 Else
                     state.state = "ERROR"
                 End If
@@ -241,8 +251,7 @@ Public Class frmFile
         tspb.Value = e.ProgressPercentage
 
         Dim state As DoWorkState = DirectCast(e.UserState, DoWorkState)
-        ' The context menu stays usable while tlBar is disabled, so rows can be deleted during a
-        ' run. The index is therefore checked before it is used.
+        ' The context menu is disabled with tlBar during a run, so the rows keep their places.
         If state.index >= 0 AndAlso state.index < lvFile.Items.Count Then
             lvFile.Items(state.index).SubItems(1).Text = state.state
         End If
@@ -253,6 +262,7 @@ Public Class frmFile
         tspb.Value = 100
 
         tlBar.Enabled = True
+        cmslv.Enabled = True
         ' Saving again needs another Convert first.
         tssbSave.Enabled = False
         AdvanceSaveToolStripMenuItem.Enabled = False

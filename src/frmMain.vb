@@ -8,9 +8,10 @@ Public Class frmMain
     End Sub
 
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Upgrade runs before the empty check, so a character set list saved under an earlier
-        ' version is carried over instead of being replaced by the defaults.
-        My.Settings.Upgrade()
+        ' Upgrade runs only while this version has no list stored, before the empty check, so a
+        ' character set list saved under an earlier version is carried over once instead of being
+        ' replaced by the defaults, and later edits are not overwritten by it.
+        If String.IsNullOrEmpty(My.Settings.CharacterSet) Then My.Settings.Upgrade()
 
         ' Defaults are written only when nothing is stored, so a list the user has edited is never
         ' reset here.

@@ -27,9 +27,12 @@ Public Class FileConvertTests
     Public Sub SavesEachFileAsUtf8AndKeepsTheOriginalAsBak()
         Dim folder = Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName
         Dim a = Big5File(folder, "a.txt", "漢語頭髮")
+        Dim locked = Big5File(folder, "locked.txt", "鎖")
         Dim b = Big5File(folder, "b.txt", "第二個")
         Dim gone = Big5File(folder, "gone.txt", "字")
-        Dim form = OpenFiles(a, b, gone)
+        Dim form = OpenFiles(a, locked, b, gone)
+        ' A file held open elsewhere fails alone: its row says ERROR and the files after it are saved.
+        Dim lock = File.Open(locked, FileMode.Open, FileAccess.Read, FileShare.None)
         File.Delete(gone)
         form.tscbSourceEncoding.ComboBox.SelectedValue = 950
         Assert.False(form.tssbSave.Enabled)
@@ -41,13 +44,15 @@ Public Class FileConvertTests
             form.tsbConvert.PerformClick()
             form.tssbSave.PerformButtonClick()
             WaitFor(Function() form.tlBar.Enabled)
-            Assert.Equal({"Done", "Done", "ERROR"}, form.lvFile.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(1).Text).ToArray())
+            Assert.Equal({"Done", "ERROR", "Done", "ERROR"}, form.lvFile.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(1).Text).ToArray())
             Assert.Equal(100, form.tspb.Value)
             Assert.Equal("漢語頭髮", File.ReadAllText(a, Encoding.UTF8))
             ' The second round replaces the older backup with what the file held before it.
             Assert.Equal(before, File.ReadAllBytes(IO.Path.ChangeExtension(a, ".bak")))
         Next
         Assert.Equal("第二個", File.ReadAllText(b, Encoding.UTF8))
+        lock.Close()
+        Assert.Equal(big5.GetBytes("鎖"), File.ReadAllBytes(locked))
 
         ' Simplified Chinese reaches every saved file, not only the preview.
         form.tsbSimplifiedChinese.PerformClick()
