@@ -150,9 +150,9 @@ Public Class Converter
                 ElseIf isToTraditionalChinese Then
                     sourceText = ToTraditionalChinese(sourceText)
                 End If
-                Dim tempstr As Byte() = Convert(EncodingSource, EncodingDestination, sourceText)
+                Dim bytes As Byte() = Convert(EncodingSource, EncodingDestination, sourceText)
                 ' Empty source gives Nothing, which leaves the destination empty.
-                If tempstr IsNot Nothing Then msDestination.Write(tempstr, 0, tempstr.Length)
+                If bytes IsNot Nothing Then msDestination.Write(bytes, 0, bytes.Length)
             Case ConvertMode.File
                 ' The file bytes are decoded as EncodingSource unless a BOM says otherwise. The
                 ' result is kept as UTF-8 text.
@@ -231,11 +231,9 @@ Public Class Converter
     Public Shared Function Convert(ByVal srcEncoding As Encoding, ByVal dstEncoding As Encoding, ByVal str As String) As Byte()
         ' Callers must handle Nothing for empty input.
         If String.IsNullOrEmpty(str) Then Return Nothing
-        Dim bytes As Byte()
         ' Characters that srcEncoding cannot represent are already replaced at this point.
         Dim srcBytes As Byte() = srcEncoding.GetBytes(str)
-        bytes = Encoding.Convert(srcEncoding, dstEncoding, srcBytes)
-        Return bytes
+        Return Encoding.Convert(srcEncoding, dstEncoding, srcBytes)
     End Function
 
     Public Shared Function Convert(ByVal srcEncoding As Encoding, ByVal str As String) As String

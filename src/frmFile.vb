@@ -155,8 +155,7 @@ Public Class frmFile
     Private Sub tsbConvert_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbConvert.Click
         If Converter Is Nothing Then Return
 
-        Dim c As Encoding = Encoding.GetEncoding(CInt(tscbSourceEncoding.ComboBox.SelectedValue))
-        Converter.SourceEncoding = c
+        Converter.SourceEncoding = Encoding.GetEncoding(CInt(tscbSourceEncoding.ComboBox.SelectedValue))
 
         If tsbSimplifiedChinese.CheckState = CheckState.Checked Then
             Converter.SimplifiedChinese = True
@@ -195,7 +194,7 @@ Public Class frmFile
         Dim max As Integer = lvFile.Items.Count - 1
         Dim argument As New DoWorkList
 
-        If e.Argument Is Nothing = False Then
+        If e.Argument IsNot Nothing Then
             argument = e.Argument
 
             For Each FilePath As String In argument.List

@@ -84,15 +84,14 @@ Public Class frmRead
         If dlgAdvanceSave.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' The target encoding is fixed before the file dialog opens. Cancelling that dialog
             ' saves nothing.
-            Dim destinationCodePage As Encoding = Encoding.GetEncoding(CInt(dlgAdvanceSave.cmbCode.SelectedValue))
+            Dim destinationEncoding As Encoding = Encoding.GetEncoding(CInt(dlgAdvanceSave.cmbCode.SelectedValue))
             If sfd.ShowDialog = Windows.Forms.DialogResult.OK Then
-                My.Computer.FileSystem.WriteAllText(sfd.FileName, txt.Text, False, destinationCodePage)
+                My.Computer.FileSystem.WriteAllText(sfd.FileName, txt.Text, False, destinationEncoding)
             End If
         End If
     End Sub
     Private Sub tsbConvert_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbConvert.Click
-        Dim sourceCodePage As Encoding = Encoding.GetEncoding(CInt(tscbSourceEncoding.ComboBox.SelectedValue))
-        Converter.SourceEncoding = sourceCodePage
+        Converter.SourceEncoding = Encoding.GetEncoding(CInt(tscbSourceEncoding.ComboBox.SelectedValue))
 
         ' SourceString is reloaded only after a paste, so converting again re-decodes the original
         ' pasted text with the newly chosen encoding rather than the output already shown in the
@@ -118,7 +117,7 @@ Public Class frmRead
     End Sub
 
 
-    Private Sub frmRead_PreviewKeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmRead_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' The box is read-only, so the form's key preview supplies Ctrl+C and Ctrl+V.
         If e.Control And e.KeyCode = Keys.C Then
             Copy(sender, New EventArgs)
