@@ -106,12 +106,7 @@ Public Class frmMain
     End Sub
 
     Private Sub niMain_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles niMain.MouseDoubleClick
-        If e.Button = Windows.Forms.MouseButtons.Left Then
-            RemoveHandler Me.Resize, AddressOf frmMain_Resize
-            Me.Show()
-            Me.WindowState = FormWindowState.Normal
-            AddHandler Me.Resize, AddressOf frmMain_Resize
-        End If
+        If e.Button = Windows.Forms.MouseButtons.Left Then ShowMain(sender, e)
     End Sub
 #End Region
 
